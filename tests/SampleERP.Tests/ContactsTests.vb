@@ -1,12 +1,5 @@
 Public Class ContactsTests
 
-    Private Shared Sub Fill(f As frmContacts, name As String, email As String, mobile As String)
-        f.txtName.Text = name
-        f.txtEmail.Text = email
-        f.txtMobile.Text = mobile
-        f.btnAdd.PerformClick()
-    End Sub
-
     <Fact>
     Public Sub SaveReplacesTheChosenCustomersContacts()
         Dim shown As New List(Of String)
@@ -15,7 +8,7 @@ Public Class ContactsTests
                   Answer(Of frmContacts)(Sub(f)
                                              f.cmbCustomers.SelectedItem = "BRICS"
                                              f.btnInsertContact.PerformClick()
-                                             Fill(f, "Zara", "zara@brics.in", "9876543210")
+                                             AddContact(f, "Zara", "zara@brics.in", "9876543210")
                                              f.lstContacts.SelectedItem = "Rita"
                                              f.btnRemoveContact.PerformClick()
                                              f.btnSave.PerformClick()
@@ -33,12 +26,12 @@ Public Class ContactsTests
             Drive(Sub() main.ContactsToolStripMenuItem.PerformClick(),
                   Answer(Of frmContacts)(Sub(f)
                                              f.btnInsertContact.PerformClick()
-                                             Fill(f, "", "ann@abb.in", "98")
-                                             Fill(f, "Ann", "", "98")
-                                             Fill(f, "Ann", "ann@abb.in", "")
+                                             AddContact(f, "", "ann@abb.in", "98")
+                                             AddContact(f, "Ann", "", "98")
+                                             AddContact(f, "Ann", "ann@abb.in", "")
                                              Assert.Equal(4, f.lstContacts.Items.Count)
                                              Assert.True(f.grpContact.Enabled)
-                                             Fill(f, " gOPAL ", "gopal@abb.in", "98")
+                                             AddContact(f, " gOPAL ", "gopal@abb.in", "98")
                                              Assert.Equal(4, f.lstContacts.Items.Count)
                                              f.btnCancel.PerformClick()
                                          End Sub),

@@ -90,10 +90,7 @@ Public Class InvoiceTests
                   Answer(Of frmContacts)(Sub(f)
                                              Assert.Equal("MSPL", f.cmbCustomers.Text)
                                              f.btnInsertContact.PerformClick()
-                                             f.txtName.Text = "Anil"
-                                             f.txtEmail.Text = "anil@mspl.in"
-                                             f.txtMobile.Text = "9123456780"
-                                             f.btnAdd.PerformClick()
+                                             AddContact(f, "Anil", "anil@mspl.in", "9123456780")
                                              f.btnSave.PerformClick()
                                          End Sub),
                   Message(shown))

@@ -26,6 +26,14 @@ Friend Module Screens
                                       End Sub)
     End Function
 
+    ''' <summary>Types a contact into the contacts screen and presses Add.</summary>
+    Friend Sub AddContact(f As frmContacts, name As String, email As String, mobile As String)
+        f.txtName.Text = name
+        f.txtEmail.Text = email
+        f.txtMobile.Text = mobile
+        f.btnAdd.PerformClick()
+    End Sub
+
     ''' <summary>The main window, loaded, over an empty shared customer list.</summary>
     Friend Function StartMain() As frmMain
         g_Customers.Clear()

@@ -15,11 +15,11 @@ Public Class frmCustomer
 
         Dim customer As clsCustomer
         Dim dlgMsg As New frmMesssage
-        If txtCustomerName.Text.Length = 0 Then
+        If txtCustomerName.Text.Trim.Length = 0 Then
             dlgMsg.lstMessages.Items.Add("Company Name field is blank")
         End If
 
-        If txtGSTN.Text.Length = 0 Then
+        If txtGSTN.Text.Trim.Length = 0 Then
             dlgMsg.lstMessages.Items.Add("GSTN field is blank")
         End If
 

@@ -93,13 +93,13 @@ Public Class frmContacts
     End Sub
 
     Private Sub lstContacts_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lstContacts.SelectedIndexChanged
-        btnRemoveContact.Enabled = True
+        btnRemoveContact.Enabled = lstContacts.SelectedIndex >= 0
     End Sub
 
     Private Sub btnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
         ' Name, email and mobile are required; position is optional. The first empty field takes
         ' focus and stops the add.
-        If txtName.Text.Length = 0 Then
+        If txtName.Text.Trim.Length = 0 Then
             txtName.Select()
             Exit Sub
         End If
@@ -130,7 +130,7 @@ Public Class frmContacts
         Next
 
 
-        lstContacts.Items.Add(txtName.Text)
+        lstContacts.Items.Add(txtName.Text.Trim)
         txtName.Text = ""
         txtEmail.Text = ""
         txtMobile.Text = ""

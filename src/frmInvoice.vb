@@ -117,7 +117,7 @@ Public Class frmInvoice
     End Sub
 
     Private Sub lstContacts_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lstItems.SelectedIndexChanged
-        btnDelete.Enabled = True
+        btnDelete.Enabled = lstItems.SelectedIndex >= 0
     End Sub
 
     Private Sub btnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
@@ -183,9 +183,10 @@ Public Class frmInvoice
                     cmbContacts.Items.Add(strContact)
                 Next
                 If cmbContacts.Items.Count > 0 Then cmbContacts.SelectedIndex = 0
-                Exit Sub
+                Exit For
             End If
         Next
+        objContact.Dispose()
     End Sub
 
     Private Sub cmbCustomers_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbCustomers.SelectedIndexChanged

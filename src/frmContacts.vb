@@ -31,7 +31,7 @@ Public Class frmContacts
         objMessages.Dispose()
         Close()
     End Sub
-    Private Sub frmContact_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmContacts_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Setting the text selects the matching name, which raises SelectedIndexChanged and fills
         ' the contact list.
         LoadCustomers()

@@ -69,7 +69,7 @@ Public Class frmCustomer
         End If
     End Sub
 
-    Private Sub frmContact_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmCustomer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Clearing discards the designer's items, so the lists come only from the constant
         ' classes.
@@ -138,7 +138,7 @@ Public Class frmCustomer
     ''' Enter moves focus along name, state, region, GSTN, PAN, branches, employees, company type,
     ''' Save. The last step only focuses Save; it does not click it.
     ''' </summary>
-    Private Sub txtCompanyName_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCustomerName.KeyPress
+    Private Sub txtCustomerName_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCustomerName.KeyPress
         If e.KeyChar = vbCr Then
             cmbStates.Select()
         End If

@@ -36,7 +36,7 @@ Public Class frmInvoice
         Close()
     End Sub
 
-    Private Sub frmContact_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmInvoice_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Sorted is set in the designer, so the order of these Adds does not decide the display
         ' order, and index 0 below is the first name alphabetically.
         cmbItemTypes.Items.Clear()
@@ -80,31 +80,31 @@ Public Class frmInvoice
         End If
     End Sub
 
-    Private Sub cmbItems_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cmbItemTypes.KeyPress
+    Private Sub cmbItemTypes_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cmbItemTypes.KeyPress
         If e.KeyChar = Chr(13) Then
             txtQuantity.Select()
         End If
     End Sub
 
-    Private Sub txtEmail_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtQuantity.KeyPress
+    Private Sub txtQuantity_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtQuantity.KeyPress
         If e.KeyChar = Chr(13) Then
             txtPrice.Select()
         End If
     End Sub
 
-    Private Sub txtMobile_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtPrice.KeyPress
+    Private Sub txtPrice_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtPrice.KeyPress
         If e.KeyChar = Chr(13) Then
             txtTax.Select()
         End If
     End Sub
 
-    Private Sub txtPosition_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTax.KeyPress
+    Private Sub txtTax_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTax.KeyPress
         If e.KeyChar = Chr(13) Then
             btnAdd.Select()
         End If
     End Sub
 
-    Private Sub btnAddContact_Click(sender As Object, e As EventArgs) Handles btnInsert.Click
+    Private Sub btnInsert_Click(sender As Object, e As EventArgs) Handles btnInsert.Click
         grpItem.Enabled = True
         ' Delete stays off until an item is selected in the list.
         btnDelete.Enabled = False
@@ -116,7 +116,7 @@ Public Class frmInvoice
         cmbItemTypes.Select()
     End Sub
 
-    Private Sub lstContacts_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lstItems.SelectedIndexChanged
+    Private Sub lstItems_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lstItems.SelectedIndexChanged
         btnDelete.Enabled = lstItems.SelectedIndex >= 0
     End Sub
 

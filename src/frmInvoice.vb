@@ -40,20 +40,20 @@ Public Class frmInvoice
         ' Sorted is set in the designer, so the order of these Adds does not decide the display
         ' order, and index 0 below is the first name alphabetically.
         cmbItemTypes.Items.Clear()
-        Dim obj As New clsItemType
+        Dim objItemTypes As New clsItemType
         With cmbItemTypes.Items
-            .Add(obj.DesktopComputer)
-            .Add(obj.Fan)
-            .Add(obj.HardDisk)
-            .Add(obj.Keyboard)
-            .Add(obj.Laptop)
-            .Add(obj.Mobile)
-            .Add(obj.Monitor)
-            .Add(obj.Mouse)
-            .Add(obj.PenDrive)
-            .Add(obj.Printer)
-            .Add(obj.Television)
-            .Add(obj.WashingMachine)
+            .Add(objItemTypes.DesktopComputer)
+            .Add(objItemTypes.Fan)
+            .Add(objItemTypes.HardDisk)
+            .Add(objItemTypes.Keyboard)
+            .Add(objItemTypes.Laptop)
+            .Add(objItemTypes.Mobile)
+            .Add(objItemTypes.Monitor)
+            .Add(objItemTypes.Mouse)
+            .Add(objItemTypes.PenDrive)
+            .Add(objItemTypes.Printer)
+            .Add(objItemTypes.Television)
+            .Add(objItemTypes.WashingMachine)
         End With
         cmbItemTypes.SelectedIndex = 0
 
@@ -154,28 +154,28 @@ Public Class frmInvoice
     End Sub
 
     Private Sub btnCreateCustomer_Click(sender As Object, e As EventArgs) Handles btnCreateCustomer.Click
-        Dim objCustomer As New frmCustomer()
-        objCustomer.ShowDialog()
+        Dim frmCustomer1 As New frmCustomer()
+        frmCustomer1.ShowDialog()
         ' ObjCustomer stays Nothing when the dialog closes without a customer being created.
-        If Not objCustomer.ObjCustomer Is Nothing Then
+        If Not frmCustomer1.ObjCustomer Is Nothing Then
             LoadCustomers()
             ' Setting Text on a DropDownList selects the matching name, which raises
             ' SelectedIndexChanged and reloads that customer's contacts.
-            cmbCustomers.Text = objCustomer.ObjCustomer.CustomerName
+            cmbCustomers.Text = frmCustomer1.ObjCustomer.CustomerName
         End If
-        objCustomer.Dispose()
+        frmCustomer1.Dispose()
     End Sub
 
     Private Sub btnNewContacts_Click(sender As Object, e As EventArgs) Handles btnNewContacts.Click
-        Dim objContact As New frmContacts()
+        Dim frmContact1 As New frmContacts()
 
         For Each objCustomer As clsCustomer In g_Customers
             ' Customers are matched by display name, and the first match wins. If no name matches,
             ' the dialog is never shown.
             If cmbCustomers.Text = objCustomer.CustomerName Then
-                objContact.objCurCustomer = objCustomer
+                frmContact1.objCurCustomer = objCustomer
 
-                objContact.ShowDialog()
+                frmContact1.ShowDialog()
                 ' Contacts are reread after the dialog closes, so the combo reflects the
                 ' customer's list as it stands then.
                 cmbContacts.Items.Clear()
@@ -186,7 +186,7 @@ Public Class frmInvoice
                 Exit For
             End If
         Next
-        objContact.Dispose()
+        frmContact1.Dispose()
     End Sub
 
     Private Sub cmbCustomers_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbCustomers.SelectedIndexChanged

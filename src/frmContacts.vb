@@ -56,7 +56,7 @@ Public Class frmContacts
     End Sub
 
     Private Sub cmbCompanyType_KeyPress(sender As Object, e As KeyPressEventArgs)
-        If CStr(e.KeyChar) = vbCr Then
+        If e.KeyChar = vbCr Then
             btnSave.Select()
         End If
     End Sub
@@ -65,25 +65,25 @@ Public Class frmContacts
     ''' Enter moves focus from name to email, mobile, position and then Add.
     ''' </summary>
     Private Sub txtName_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtName.KeyPress
-        If CStr(e.KeyChar) = vbCr Then
+        If e.KeyChar = vbCr Then
             txtEmail.Select()
         End If
     End Sub
 
     Private Sub txtEmail_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtEmail.KeyPress
-        If CStr(e.KeyChar) = vbCr Then
+        If e.KeyChar = vbCr Then
             txtMobile.Select()
         End If
     End Sub
 
     Private Sub txtMobile_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtMobile.KeyPress
-        If CStr(e.KeyChar) = vbCr Then
+        If e.KeyChar = vbCr Then
             txtPosition.Select()
         End If
     End Sub
 
     Private Sub txtPosition_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtPosition.KeyPress
-        If CStr(e.KeyChar) = vbCr Then
+        If e.KeyChar = vbCr Then
             btnAdd.Select()
         End If
     End Sub

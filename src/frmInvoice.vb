@@ -75,31 +75,31 @@ Public Class frmInvoice
     End Sub
 
     Private Sub cmbCompanyType_KeyPress(sender As Object, e As KeyPressEventArgs)
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             btnSave.Select()
         End If
     End Sub
 
     Private Sub cmbItemTypes_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cmbItemTypes.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             txtQuantity.Select()
         End If
     End Sub
 
     Private Sub txtQuantity_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtQuantity.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             txtPrice.Select()
         End If
     End Sub
 
     Private Sub txtPrice_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtPrice.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             txtTax.Select()
         End If
     End Sub
 
     Private Sub txtTax_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTax.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             btnAdd.Select()
         End If
     End Sub

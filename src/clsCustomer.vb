@@ -18,8 +18,4 @@ Public Class clsCustomer
     ''' </summary>
     Public Contacts As New List(Of String)
 
-    Public Class clsContact
-
-    End Class
-
 End Class

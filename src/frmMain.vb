@@ -36,7 +36,7 @@ Public Class frmMain
     ''' </summary>
     Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Dim customer1 As New clsCustomer
+        Dim customer1 As clsCustomer
         Dim state As New clsStateConstants
         Dim region As New clsStateRegions
         Dim size As New clsCustomerSizeType
@@ -79,9 +79,6 @@ Public Class frmMain
         customer1.Contacts.Add("Basavaraj")
 
         g_Customers.Add(customer1)
-
-        Dim contact1 As New clsCustomer.clsContact
-
 
     End Sub
 
